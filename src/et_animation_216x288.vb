@@ -1,0 +1,68 @@
+Public Class et_animation_216x288
+
+    Public local_pic As Image
+    Public local_pic_name As String
+    Private currentlyAnimating As Boolean = False
+
+    Sub AnimateImage()
+        ImageAnimator.Animate(local_pic, _
+         New EventHandler(AddressOf Me.onFrameChanged))
+    End Sub
+
+    Private Sub onFrameChanged(ByVal o As Object, ByVal e As EventArgs)
+
+    End Sub
+
+    Private Sub et_animation_216x288_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' Set the style of the form to improve drawing quality
+        Me.SetStyle(ControlStyles.DoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
+        Me.UpdateStyles()
+
+        'get picture from embedded resource
+        Dim myAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
+        ' local_pic_name must be set before Load and must match the embedded GIF's name, without
+        ' the extension.
+        Dim strName As String = "ExerciseTraining." & local_pic_name & ".gif"
+        ' Returns Nothing when no resource has this exact name.
+        Dim sr As System.IO.Stream = myAssembly.GetManifestResourceStream(strName)
+
+        'load the picture
+        local_pic = Image.FromStream(sr)
+
+        'form setup
+        currentlyAnimating = False
+
+        'animate it ;-)
+        AnimateImage()
+        tmr_216x288.Enabled = True
+        tmr_216x288.Start()
+
+    End Sub
+
+    Private Sub et_animation_216x288_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+
+        ' The picture fills the 216x288 area above the 22 px status strip.
+        e.Graphics.DrawImage(local_pic, New Point(0, 0))
+
+    End Sub
+
+    Private Sub et_animation_216x288_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+
+        ' Needs a delegate equal to the one passed in AnimateImage to unregister it.
+        ImageAnimator.StopAnimate(local_pic, AddressOf Me.onFrameChanged)
+
+    End Sub
+
+    Private Sub tmr_216x288_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmr_216x288.Tick
+
+        ' Moves to a new frame only once that frame's delay has passed, so the default 100 ms
+        ' timer caps the frame rate.
+        ImageAnimator.UpdateFrames(local_pic)
+
+        CreateGraphics.DrawImage(local_pic, New Point(0, 0))
+        Me.Invalidate()
+
+    End Sub
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class et_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_6_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox7 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox6 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox5 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox4 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_2_d As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_2_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_2_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_1_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox15 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_15_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_14_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox14 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_13_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_20_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox20 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_19_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox19 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_18_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox18 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox17 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_17_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_16_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox16 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_15_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_17_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_20_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox26 As System.Windows.Forms.RichTextBox
+End Class

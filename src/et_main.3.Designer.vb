@@ -1,0 +1,57 @@
+Partial Class et_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ll_abdominals_21_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_21_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox25 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_26_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_25_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox24 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_abdominals_25_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_24_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox23 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_23_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox22 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_abdominals_22_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_22_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_abdominals_22_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox21 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox31 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_back_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox30 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_back_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox29 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox28 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_back_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox27 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_16_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox42 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox41 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_back_15_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_14_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox40 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_13_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox39 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox38 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_back_12_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_back_11_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox37 As System.Windows.Forms.RichTextBox
+End Class

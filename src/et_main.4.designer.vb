@@ -1,0 +1,52 @@
+Partial Class et_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ll_biceps_3_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox45 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_biceps_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_biceps_2_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox44 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_biceps_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox43 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_biceps_1_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox43 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_biceps_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_4_d As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_4_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_4_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_2_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_8_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_biceps_5_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox54 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_calves_4_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox54 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_calves_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox53 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_calves_3_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox53 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_calves_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox52 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_calves_2_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_calves_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox52 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox51 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox51 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_calves_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox60 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox60 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox59 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox59 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox69 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox69 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_11_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox68 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_10_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_10_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox68 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox67 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_9_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox67 As System.Windows.Forms.RichTextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class et_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox66 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_8_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_8_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox66 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox65 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_7_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox65 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_7_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox64 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox64 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_6_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox63 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_5_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox63 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox62 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox62 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox61 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_chest_3_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox61 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_chest_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_2_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_6_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_5_d As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_5_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_4_d As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_4_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_4_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_10_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_chest_8_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox78 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox78 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_glutes_hips_9_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox77 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_8_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox77 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_glutes_hips_8_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox76 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_7_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox76 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox75 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox75 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_glutes_hips_6_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox74 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_5_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox74 As System.Windows.Forms.RichTextBox
+End Class

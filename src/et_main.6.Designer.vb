@@ -1,0 +1,53 @@
+Partial Class et_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ll_glutes_hips_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox73 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox73 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox72 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox72 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox71 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox71 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox70 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_hips_1_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox70 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_glutes_hips_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_glutes_hips_1_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_glutes_hips_8_c As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox82 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox82 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox81 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox81 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_hamstrings_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox80 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_2_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_hamstrings_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox80 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox79 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_1_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_hamstrings_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox79 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox90 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_7_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox90 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox88 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_6_b As System.Windows.Forms.LinkLabel
+    Friend WithEvents ll_quadriceps_6_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox88 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox87 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox87 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_quadriceps_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox86 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox86 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox85 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox85 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox84 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox84 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ll_quadriceps_2_a As System.Windows.Forms.LinkLabel
+End Class
