@@ -203,7 +203,8 @@ L0:
         End If
     End Sub
 
-    Private Sub et_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ' Shown, not Load: under Mono a form disabled during its own Load (f_date_checker) ignores all input once enabled again.
+    Private Sub et_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         tv_main.Nodes(0).Expand()
 
         tv_main.SelectedNode = tv_main.Nodes(0).Nodes(0).Nodes(0)
