@@ -26,7 +26,7 @@ Partial Public Class et_main
 
         On Error Resume Next
         lo_RegKey = My.Computer.Registry.LocalMachine.OpenSubKey(c_reg_folder, True)
-        lo_RegKey.DeleteValue(as_name)
+        lo_RegKey.DeleteValue(f_simple_encrypt(as_name))
         On Error GoTo 0
     End Sub
 
@@ -220,6 +220,7 @@ L0:
             et_registration.txt_code.Enabled = False
             et_registration.lbl_description.Visible = False
             et_registration.gs_registered_yn = "Y"
+            gi_days = -1
             et_registration.Close()
         End If
     End Sub
