@@ -56,7 +56,10 @@ Public Class et_registration
 
     ' FORM: CLOSING
     Private Sub et_registration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' This runs on every close, even after a successful registration. An empty or non-date
+        ' Application.Exit is ending the program: under Mono it raises this again once et_main is
+        ' disposed, and the Application.Exit below would call itself without end.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
+        ' This runs on every other close, even after a successful registration. An empty or non-date
         ' stored value makes CDate throw.
         Dim da_date_diff As Date = CDate(et_main.f_get_registry_key(c_reg_key_initdate))
         Dim ts_datepart As TimeSpan = Today.Subtract(da_date_diff)
