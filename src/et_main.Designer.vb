@@ -6,7 +6,6 @@ Partial Class et_main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim lo_muscle, lo_factor, lo_workout, lo_sheet As TreeNode
-        Me.components = New System.ComponentModel.Container
         Me.tsmi_exit = New ToolStripMenuItem("Exit")
         Me.tsmi_file = New ToolStripMenuItem("File", Nothing, Me.tsmi_exit)
         Me.tsmi_contents = New ToolStripMenuItem("Contents")
