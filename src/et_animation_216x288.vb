@@ -3,6 +3,7 @@ Public Class et_animation_216x288
     Public local_pic As Image
     Public local_pic_name As String
     Private currentlyAnimating As Boolean = False
+    Private sr As System.IO.Stream
 
     Sub AnimateImage()
         ImageAnimator.Animate(local_pic, _
@@ -25,7 +26,7 @@ Public Class et_animation_216x288
         ' the extension.
         Dim strName As String = "ExerciseTraining." & local_pic_name & ".gif"
         ' Returns Nothing when no resource has this exact name.
-        Dim sr As System.IO.Stream = myAssembly.GetManifestResourceStream(strName)
+        sr = myAssembly.GetManifestResourceStream(strName)
 
         'load the picture
         local_pic = Image.FromStream(sr)
@@ -51,6 +52,8 @@ Public Class et_animation_216x288
 
         ' Needs a delegate equal to the one passed in AnimateImage to unregister it.
         ImageAnimator.StopAnimate(local_pic, AddressOf Me.onFrameChanged)
+        local_pic.Dispose()
+        sr.Dispose()
 
     End Sub
 
@@ -60,7 +63,9 @@ Public Class et_animation_216x288
         ' timer caps the frame rate.
         ImageAnimator.UpdateFrames(local_pic)
 
-        CreateGraphics.DrawImage(local_pic, New Point(0, 0))
+        Using lo_graphics As Graphics = CreateGraphics()
+            lo_graphics.DrawImage(local_pic, New Point(0, 0))
+        End Using
         Me.Invalidate()
 
     End Sub

@@ -3,6 +3,7 @@ Public Class et_animation_288x216
     Public local_pic As Image
     Public local_pic_name As String
     Private currentlyAnimating As Boolean = False
+    Private sr As System.IO.Stream
 
     Sub AnimateImage()
         ImageAnimator.Animate(local_pic, _
@@ -17,6 +18,8 @@ Public Class et_animation_288x216
 
         ' Needs a delegate equal to the one passed in AnimateImage to unregister it.
         ImageAnimator.StopAnimate(local_pic, AddressOf Me.onFrameChanged)
+        local_pic.Dispose()
+        sr.Dispose()
 
     End Sub
 
@@ -25,7 +28,9 @@ Public Class et_animation_288x216
         ' With the 1000 ms interval, the frame shown changes at most once per second.
         ImageAnimator.UpdateFrames(local_pic)
 
-        CreateGraphics.DrawImage(local_pic, New Point(0, 0))
+        Using lo_graphics As Graphics = CreateGraphics()
+            lo_graphics.DrawImage(local_pic, New Point(0, 0))
+        End Using
         Me.Invalidate()
 
     End Sub
@@ -42,7 +47,7 @@ Public Class et_animation_288x216
         ' the extension.
         Dim strName As String = "ExerciseTraining." & local_pic_name & ".gif"
         ' Returns Nothing when no resource has this exact name.
-        Dim sr As System.IO.Stream = myAssembly.GetManifestResourceStream(strName)
+        sr = myAssembly.GetManifestResourceStream(strName)
 
         'load the picture
         local_pic = Image.FromStream(sr)

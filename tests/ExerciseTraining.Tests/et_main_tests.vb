@@ -77,6 +77,46 @@ Public Class et_main_tests
               End Sub)
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal ao_name As IntPtr) As IntPtr
+    Private Declare Function XResQueryClientResources Lib "libXRes.so.1" (ByVal ao_display As IntPtr, ByVal ao_xid As IntPtr, ByRef ai_types As Integer, ByRef ao_types As IntPtr) As Integer
+
+    ' How many resources the X server holds for the client that owns ao_form's window (XResType: an Atom, then its count).
+    Private Shared Function f_x_resources(ByVal ao_display As IntPtr, ByVal ao_form As Form) As Integer
+        Dim li_types As Integer = 0
+        Dim lo_types As IntPtr = IntPtr.Zero
+        Dim li_total As Integer = 0
+
+        Application.DoEvents()
+        XResQueryClientResources(ao_display, ao_form.Handle, li_types, lo_types)
+        For li_type As Integer = 0 To li_types - 1
+            li_total += Runtime.InteropServices.Marshal.ReadInt32(lo_types, li_type * 16 + 8)
+        Next
+        Return li_total
+    End Function
+
+    ' Ten frames of either animation window leave nothing behind on the X server.
+    <Fact>
+    Public Sub an_animation_frees_each_frame_it_draws()
+        p_run(Sub()
+                  Dim lo_main As et_main = f_trial()
+                  Dim lo_display As IntPtr = XOpenDisplay(IntPtr.Zero)
+                  Dim lo_click As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                  Dim lo_tick As Reflection.MethodInfo = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+                  For Each lo_link As LinkLabel In {lo_main.ll_abdominals_1_a, lo_main.ll_abdominals_7_a}
+                      lo_click.Invoke(lo_link, {New LinkLabelLinkClickedEventArgs(lo_link.Links(0))})
+                      Dim lo_window As Form = If(lo_link Is lo_main.ll_abdominals_1_a, CType(MyProject.Forms.et_animation_288x216, Form), MyProject.Forms.et_animation_216x288)
+                      Dim lo_timer As Timer = If(lo_link Is lo_main.ll_abdominals_1_a, MyProject.Forms.et_animation_288x216.tmr_288x216, MyProject.Forms.et_animation_216x288.tmr_216x288)
+                      Dim li_before As Integer = f_x_resources(lo_display, lo_window)
+
+                      For li_frame As Integer = 1 To 10
+                          lo_tick.Invoke(lo_timer, {EventArgs.Empty})
+                      Next
+                      Assert.Equal(li_before, f_x_resources(lo_display, lo_window))
+                  Next
+              End Sub)
+    End Sub
+
     ' Mono's WebBrowser.Print is not implemented: each page's button reaches it through its own handler.
     <Fact>
     Public Sub each_factor_page_prints_its_own_browser()
