@@ -401,9 +401,9 @@ Partial Class et_main
         Me.GroupBox122 = f_group(Me.tp_triceps, "Tricep Pulldown Rope")
         Me.ll_triceps_11_a = f_link(Me.GroupBox122, "Tricep Pulldown Rope Standing")
         Me.ll_triceps_11_b = f_link(Me.GroupBox122, "Tricep Pulldown Rope Kneeling")
-        Me.tb_heart_rate_chart = f_page(lo_factor, "Heart Rate Chart")
-        Me.wb_heart_rate_chart = f_browser(Me.tb_heart_rate_chart)
-        p_print_button(Me.tb_heart_rate_chart, AddressOf btn_heart_rate_chart_Click)
+        Me.tp_heart_rate_chart = f_page(lo_factor, "Heart Rate Chart")
+        Me.wb_heart_rate_chart = f_browser(Me.tp_heart_rate_chart)
+        p_print_button(Me.tp_heart_rate_chart, AddressOf btn_heart_rate_chart_Click)
         Me.tp_target_training = f_page(lo_factor, "Target Training")
         Me.wb_target_training = f_browser(Me.tp_target_training)
         p_print_button(Me.tp_target_training, AddressOf btn_target_training_Click)
@@ -431,8 +431,8 @@ Partial Class et_main
         Me.wb_super_set = f_browser(Me.tp_super_set)
         Me.tp_womens_mass = f_page(lo_workout, "Women's Mass")
         Me.wb_womens_mass = f_browser(Me.tp_womens_mass)
-        Me.tb_womens_workout = f_page(lo_workout, "Women's Workout")
-        Me.wb_womens_workout = f_browser(Me.tb_womens_workout)
+        Me.tp_womens_workout = f_page(lo_workout, "Women's Workout")
+        Me.wb_womens_workout = f_browser(Me.tp_womens_workout)
         Me.tp_4_week_cycle_sht = f_page(lo_sheet, "4 Week Cycle Sht")
         Me.wb_4_week_cycle_sht = f_browser(Me.tp_4_week_cycle_sht)
         Me.tp_compound_set_sht = f_page(lo_sheet, "Compound Set Sht")
@@ -522,8 +522,8 @@ Partial Class et_main
     Friend WithEvents tp_sample_routine As System.Windows.Forms.TabPage
     Friend WithEvents tp_super_set As System.Windows.Forms.TabPage
     Friend WithEvents tp_womens_mass As System.Windows.Forms.TabPage
-    Friend WithEvents tb_womens_workout As System.Windows.Forms.TabPage
-    Friend WithEvents tb_heart_rate_chart As System.Windows.Forms.TabPage
+    Friend WithEvents tp_womens_workout As System.Windows.Forms.TabPage
+    Friend WithEvents tp_heart_rate_chart As System.Windows.Forms.TabPage
     Friend WithEvents tp_recovery As System.Windows.Forms.TabPage
     Friend WithEvents tp_target_training As System.Windows.Forms.TabPage
     Friend WithEvents tp_training_factors As System.Windows.Forms.TabPage

@@ -21,7 +21,7 @@ Public Class et_main_tests
                   Dim lo_main As et_main = f_trial()
 
                   lo_main.tv_main.SelectedNode = lo_main.tv_main.Nodes(1)
-                  Assert.Same(lo_main.tb_heart_rate_chart, lo_main.tc_main.SelectedTab)
+                  Assert.Same(lo_main.tp_heart_rate_chart, lo_main.tc_main.SelectedTab)
                   Assert.Equal("Training", lo_main.tssl_main.Text)
                   lo_main.tv_main.SelectedNode = lo_main.tv_main.Nodes(0).Nodes(0)
                   Assert.Same(lo_main.tp_abdominals, lo_main.tc_main.SelectedTab)
