@@ -1,4 +1,4 @@
-' Jobs 8 to 14: the tree, the exercise links, the training pages, Print and the Help menu.
+' The tree, the exercise links, the training pages, Print and the Help menu.
 Public Class et_main_tests
 
     <Fact>

@@ -1,4 +1,4 @@
-' Jobs 5 to 7: Register, Buy Code and Help > Registration. No test makes a registration code.
+' Register, Buy Code and Help > Registration. No test makes a registration code.
 Public Class et_registration_tests
 
     ' An empty Code, and a pair whose code does not fit, each show the message and store nothing.

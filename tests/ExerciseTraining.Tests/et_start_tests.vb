@@ -1,4 +1,4 @@
-' Jobs 1 to 4 and 15: the start, the trial on a first run, its countdown, its end, and Exit.
+' The start, the trial on a first run, its countdown, its end, and Exit.
 Public Class et_start_tests
 
     ' The exe starts et_main through My.Application, whose Shown handler stores the trial's start.
